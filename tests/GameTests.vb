@@ -1,5 +1,4 @@
 Imports Microsoft.VisualBasic.ApplicationServices
-Imports QuickGame
 
 Public Class GameTests
 
