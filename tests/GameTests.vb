@@ -2,9 +2,9 @@ Imports Microsoft.VisualBasic.ApplicationServices
 
 Public Class GameTests
 
-    Private Shared Function Raise(target As Object, handler As String, e As EventArgs) As Object
-        Return target.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {e})
-    End Function
+    Private Shared Sub Raise(target As Object, handler As String, e As EventArgs)
+        target.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {e})
+    End Sub
 
     Private Shared Sub Click(form As Form1)
         Raise(form.PictureBox1, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 50, 50, 0))
